@@ -108,24 +108,28 @@ Partial Public Class Form1
         Select Case Asc(e.KeyChar)
             Case Keys.Enter
                 If autoident.CheckState = CheckState.Checked Then
-                    Dim current_line, char_ptr, this_line, blank, trimmed
-                    ' The line above the caret is the one whose leading spaces are copied onto the
-                    ' new line.
-                    current_line = sender.GetLineFromCharIndex(sender.SelectionStart) - 1
-                    If current_line < sender.Lines.Length Then
-                        this_line = sender.Lines(current_line)
-                        trimmed = LTrim(this_line)
-                        ' Leading spaces are counted as the length difference, e.g. "   ld" (5)
-                        ' minus "ld" (2) gives 3. LTrim strips spaces only, so tabs are not
-                        ' counted.
-                        char_ptr = Len(this_line) - Len(trimmed)
-                        blank = ""
-                        Do While char_ptr > 0
-                            blank = blank & " "
-                            char_ptr = char_ptr - 1
-                        Loop
-                        sender.SelectedText = blank
-                    End If
+                    ' Under Mono the new line is in the text only after KeyPress, so the indent is
+                    ' added once the key has been handled.
+                    BeginInvoke(Sub()
+                        Dim current_line, char_ptr, this_line, blank, trimmed
+                        ' The line above the caret is the one whose leading spaces are copied onto the
+                        ' new line.
+                        current_line = sender.GetLineFromCharIndex(sender.SelectionStart) - 1
+                        If current_line < sender.Lines.Length Then
+                            this_line = sender.Lines(current_line)
+                            trimmed = LTrim(this_line)
+                            ' Leading spaces are counted as the length difference, e.g. "   ld" (5)
+                            ' minus "ld" (2) gives 3. LTrim strips spaces only, so tabs are not
+                            ' counted.
+                            char_ptr = Len(this_line) - Len(trimmed)
+                            blank = ""
+                            Do While char_ptr > 0
+                                blank = blank & " "
+                                char_ptr = char_ptr - 1
+                            Loop
+                            sender.SelectedText = blank
+                        End If
+                    End Sub)
                 End If
         End Select
     End Sub

@@ -46,6 +46,8 @@ Module functions
 '   help file procedure
     Public Sub show_help(ByRef title As String, ByRef name As String)
         Dim test
+        ' Paths are written with "\"; this platform's separator lets File.Exists find them here too.
+        name = name.Replace("\", Path.DirectorySeparatorChar)
         ' Names starting with HTTP or FILE are taken as addresses and skip the File.Exists test.
         test = UCase(Left(name, 4))
         If File.Exists(name) Or test = "HTTP" Or test = "FILE" Then
@@ -241,7 +243,9 @@ Module functions
             ' selected from 3 with length 2.
             If ind >= i Then tmp = "" Else tmp = Mid(box.Text, ind + 1, i - ind)
             If tmp > "" Then
-                box.SelectionStart = ind
+                ' Mono raises SelectionChanged even when the start is set to the value it has,
+                ' which would run this again without end.
+                If box.SelectionStart <> ind Then box.SelectionStart = ind
                 box.SelectionLength = i - ind
             End If
             Return tmp
