@@ -19,7 +19,7 @@ Module functions
         ' find just selected is the one replaced; after a replace it starts past the current
         ' selection.
         If lastsearch = 2 Then tmp = sourcebox.SelectionLength
-        If sourcebox.Find(Form1.lookfor.Text, sourcebox.SelectionStart + tmp, 0) > -1 Then
+        If find_text(Form1.lookfor.Text, sourcebox.SelectionStart + tmp) > -1 Then
             sourcebox.SelectedText = Form1.replacetext.Text
             lastsearch = 2
         Else
@@ -33,7 +33,7 @@ Module functions
     Public Sub search_for()
         ' Searching from the end of the selection makes repeated finds step to the next match
         ' instead of finding the same one again.
-        If sourcebox.Find(Form1.lookfor.Text, sourcebox.SelectionStart + sourcebox.SelectionLength, RichTextBoxFinds.None) = -1 Then
+        If find_text(Form1.lookfor.Text, sourcebox.SelectionStart + sourcebox.SelectionLength) = -1 Then
             Form2.Hide()
             Form4.Hide()
             ' A failed find resets the mode, so the next replace starts at the selection start
@@ -42,6 +42,16 @@ Module functions
             MsgBox("Search term not found !" & vbLf & ">> " & Form1.lookfor.Text & " <<", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Find :")
         End If
     End Sub
+
+'   find text in sourcebox and select it, as RichTextBox.Find does on Windows; Mono's Find only
+'   returns where it is. The length goes first, so the one SelectionChanged sees the whole match.
+    Public Function find_text(ByVal text As String, ByVal start As Integer) As Integer
+        find_text = sourcebox.Find(text, start, RichTextBoxFinds.None)
+        If find_text > -1 Then
+            sourcebox.SelectionLength = text.Length
+            sourcebox.SelectionStart = find_text
+        End If
+    End Function
 
 '   help file procedure
     Public Sub show_help(ByRef title As String, ByRef name As String)
@@ -136,9 +146,9 @@ Module functions
 
 '   LOAD
     Public Sub load_from_file(ByRef name As String)
-        ' The tab shows only the part after the last backslash, or the whole name if there is
+        ' The tab shows only the part after the last path separator, or the whole name if there is
         ' none.
-        Dim tmp As Array = Split(name, "\")
+        Dim tmp As Array = Split(name, Path.DirectorySeparatorChar)
         Form1.tab1.Text = "Code View - [ " & tmp(tmp.Length - 1) & " ]"
         Form1.open.FileName = name
         Form1.save.FileName = name
@@ -151,7 +161,7 @@ Module functions
 
 '   SAVE
     Public Sub save_to_file(ByRef name As String)
-        Dim tmp As Array = Split(name, "\")
+        Dim tmp As Array = Split(name, Path.DirectorySeparatorChar)
         Form1.tab1.Text = "Code View - [ " & tmp(tmp.Length - 1) & " ]"
         Dim temp1 As Integer = Form1.source.SelectionStart
         Dim temp2 As Integer = Form1.source.SelectionLength

@@ -43,7 +43,7 @@ Module image_converter
         Dim details As Object
         Form1.pic.ImageLocation = name
         Form1.pic.Load()
-        details = Split(name, "\")
+        details = Split(name, IO.Path.DirectorySeparatorChar)
         Form1.tab2.Text = "Image converter [ " & details(UBound(details)) & " ]"
         ' The type shown is the last three characters of the path. For "photo.png" that is "PNG".
         details = UCase(Right(name, 3))

@@ -51,7 +51,7 @@ Module object_importer
 		Return s
 	End Function
 
-	Function reverse(ByRef s As String) As String
+	Function reverse(ByVal s As String) As String
 		'make reverse string of s. Indata: s  Outdata: reverse
 		Dim a As String
 		Dim i As Integer

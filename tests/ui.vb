@@ -1,0 +1,82 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test on one thread that lives as long as the run: the program's forms are its
+''' default instances (My.Forms), which belong to the thread that made them. Before the first
+''' test, WINDIR points at a folder of the run's own for T9002.ini, and the working folder is the
+''' one that holds docs\ and T9002.xml, as when the program is started.
+''' </summary>
+Module ui
+    Public ReadOnly windir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "t9002-tests-" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly jobs As New BlockingCollection(Of Action)
+
+    Sub New()
+        Environment.SetEnvironmentVariable("WINDIR", windir)
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim worker As New Thread(Sub()
+                                     ' The test host's own arguments are not the program's.
+                                     command_line()
+                                     For Each job In jobs.GetConsumingEnumerable()
+                                         job()
+                                     Next
+                                 End Sub)
+        worker.IsBackground = True
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+    End Sub
+
+    ''' <summary>Shows Form1 as the program does, then runs the test on the forms' thread.</summary>
+    Public Sub run(ByVal test As Action)
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim
+        jobs.Add(Sub()
+                     Try
+                         Forms.Form1.Show()
+                         Application.DoEvents()
+                         sourcebox = Forms.Form1.source
+                         test()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        ' A MsgBox or a file dialog would wait for a user: the test fails instead of hanging.
+        Assert.True(done.Wait(20000), "the test waited for a user")
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Sets the arguments that My.Application.CommandLineArgs gives the program.</summary>
+    Public Sub command_line(ByVal ParamArray args() As String)
+        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Global.T9002.My.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
+    End Sub
+
+    ''' <summary>Closes the main window with nothing to save and opens a new one, as at the next start.</summary>
+    Public Sub restart()
+        back = Forms.Form1.source.Text
+        ' The GROB format menu that load_options opens would outlive its window in this process.
+        Forms.Form1.ifile.HideDropDown()
+        Forms.Form1.Close()
+        Application.DoEvents()
+        Assert.True(Forms.Form1.IsHandleCreated = False)
+        Forms.Form1.Show()
+        Application.DoEvents()
+        sourcebox = Forms.Form1.source
+    End Sub
+
+    ''' <summary>Calls a form's own event handler, as the event would.</summary>
+    Public Sub raise(ByVal form As Form, ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {sender, e})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Puts text in the editor with the caret at the given place and nothing changed.</summary>
+    Public Sub edit(ByVal text As String, ByVal caret As Integer)
+        Forms.Form1.source.Text = text
+        Forms.Form1.source.SelectionStart = caret
+        Forms.Form1.source.SelectionLength = 0
+        back = Forms.Form1.source.Text
+    End Sub
+End Module
