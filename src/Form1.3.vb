@@ -396,5 +396,52 @@ Partial Public Class Form1
         title.Left = (screen.Width - title.Width) \ 2
     End Sub
 
+    Private Sub formtocode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles formtocode.Click
+        form_to_code()
+    End Sub
+
+    Private Sub lform_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lform.Click
+        form_from_file()
+    End Sub
+
+    Private Sub sform_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sform.Click
+        form_to_file()
+    End Sub
+
+    Private Sub cform_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cform.Click
+        clear_form()
+    End Sub
+
+    ' Each box of a properties panel hands its value to the selected element, n being the panel.
+    Private Sub prop1_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles text1.KeyUp, posx1.KeyUp, posy1.KeyUp, width1.KeyUp, height1.KeyUp
+        set_properties(sender, 1)
+    End Sub
+
+    Private Sub prop2_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles init2.KeyUp, posx2.KeyUp, posy2.KeyUp, width2.KeyUp, height2.KeyUp, help2.KeyUp, reset2.KeyUp, ticks2.Click
+        set_properties(sender, 2)
+    End Sub
+
+    Private Sub prop3_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles posx3.KeyUp, posy3.KeyUp, help3.KeyUp, reset3.Click, init3.Click
+        set_properties(sender, 3)
+    End Sub
+
+    Private Sub prop4_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles posx4.KeyUp, posy4.KeyUp, width4.KeyUp, height4.KeyUp, help4.KeyUp, choose4.KeyUp, reset4.KeyUp, init4.KeyUp
+        set_properties(sender, 4)
+    End Sub
+
+    Private Sub handler_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles handler.TextChanged
+        ' InitializeComponent sets this text too, before the form designer can use the form.
+        If Created Then set_properties(sender, 5)
+    End Sub
+
+    Private Sub screen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles screen.Click, title.Click, titlebar.Click
+        ' Back to the form's own properties and Form Handler.
+        unselect_items()
+        show_prop(0)
+    End Sub
+
+    Private Sub batch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles batch.Click
+        If folder.ShowDialog = Windows.Forms.DialogResult.OK Then batch_convert(folder.SelectedPath)
+    End Sub
 
 End Class

@@ -795,6 +795,6 @@ Module form_designer
     End Function
     Public Function round3(ByVal n As Integer)
         ' Integer division truncates toward zero, so 100 gives 99 and -4 gives -3.
-        round3 = n \ 3 * 3
+        round3 = (n \ 3) * 3
     End Function
 End Module

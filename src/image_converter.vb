@@ -47,8 +47,9 @@ Module image_converter
         Form1.tab2.Text = "Image converter [ " & details(UBound(details)) & " ]"
         ' The type shown is the last three characters of the path. For "photo.png" that is "PNG".
         details = UCase(Right(name, 3))
-        Form1.status.Text = Form1.pic.Width & " X " & Form1.pic.Height & " " & details & " image loaded !"
+        ' Under Mono the picture box takes the image's size only once its tab is shown.
         Form1.tab.SelectTab(1)
+        Form1.status.Text = Form1.pic.Width & " X " & Form1.pic.Height & " " & details & " image loaded !"
         image_loaded = True
     End Sub
 
@@ -222,15 +223,16 @@ Module image_converter
 #End Region
 
     ''' <summary>
-    ''' "C:\img\a.hp" becomes "C:\img\mask_a.hp". A name with no backslash just gets the prefix.
+    ''' "C:\img\a.hp" becomes "C:\img\mask_a.hp", "/img/a.hp" here "/img/mask_a.hp". A name with no
+    ''' path separator just gets the prefix.
     ''' </summary>
     Public Function mask_file(ByRef name As String) As String
         Dim i As Integer
         Dim details() As Object
         Dim res As String
-        details = Split(name, "\")
+        details = Split(name, IO.Path.DirectorySeparatorChar)
         For i = 0 To details.Length - 2
-            res &= details(i) & "\"
+            res &= details(i) & IO.Path.DirectorySeparatorChar
         Next
         res &= "mask_" & details(details.Length - 1)
         Return res
@@ -852,6 +854,20 @@ Module image_converter
             Cursor.Current = Cursors.Default
             Form1.status.Text = "DONE... Converted to file !"
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Every image of the folder is written beside it, with the extension that "to File" gives the
+    ''' current format.
+    ''' </summary>
+    Public Sub batch_convert(ByVal path As String)
+        For Each name As String In IO.Directory.GetFiles(path)
+            Dim ext As String = LCase(IO.Path.GetExtension(name))
+            If ext <> "" And InStr(image_extensions & ".", ext & ".") > 0 Then
+                load_image(name)
+                batch_convert_to_file(IO.Path.ChangeExtension(name, Choose(gtype, "gro4", "gro2", "gro", "pf2", "pf3", "pf4", "pf5")))
+            End If
+        Next
     End Sub
 
     Private Sub reset_progress()

@@ -52,6 +52,32 @@ Public Class CodeViewTests
     End Sub
 
     <Fact>
+    Public Sub new_asks_then_starts_again_from_the_template()
+        run(Sub()
+                edit("DUP", 3)
+                Forms.Form1.tab1.Text = "Code View - [ x.rpl ]"
+                answer_dialog()
+                Forms.Form1.newfile.PerformClick()
+                Assert.Equal("::" & vbLf & vbLf & ";" & vbLf & "@", Forms.Form1.source.Text)
+                Assert.Equal(3, Forms.Form1.source.SelectionStart)
+                Assert.Equal("Code View", Forms.Form1.tab1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub save_without_a_name_asks_for_one()
+        Dim name As String = Path.Combine(windir, "saveas.rpl")
+        run(Sub()
+                Forms.Form1.save.FileName = ""
+                edit("ROT", 0)
+                answer_dialog(name)
+                Forms.Form1.savefile.PerformClick()
+                Assert.Equal("ROT", File.ReadAllText(name))
+                Assert.Equal("Code View - [ saveas.rpl ]", Forms.Form1.tab1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub a_dropped_source_file_opens_and_dropped_text_goes_in_at_the_caret()
         Dim name As String = Path.Combine(windir, "drop.rpl")
         File.WriteAllText(name, "DROP" & vbLf)

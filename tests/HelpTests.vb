@@ -14,18 +14,18 @@ Public Class HelpTests
 
     <Fact>
     Public Sub a_pdf_document_goes_to_the_pdf_view()
-        File.WriteAllText(Path.Combine("docs", "sysrpl.pdf"), "%PDF-1.4")
-        Try
-            run(Sub()
+        run(Sub()
+                File.WriteAllText(Path.Combine("docs", "sysrpl.pdf"), "%PDF-1.4")
+                Try
                     Forms.Form1.objhelp.PerformClick()
-                    Assert.True(Forms.Form3.pdf.Visible)
-                    Assert.False(Forms.Form3.help.Visible)
-                    Assert.Contains("sysrpl.pdf", Forms.Form3.pdf.Text)
-                    Forms.Form3.Close()
-                End Sub)
-        Finally
-            File.Delete(Path.Combine("docs", "sysrpl.pdf"))
-        End Try
+                Finally
+                    File.Delete(Path.Combine("docs", "sysrpl.pdf"))
+                End Try
+                Assert.True(Forms.Form3.pdf.Visible)
+                Assert.False(Forms.Form3.help.Visible)
+                Assert.Contains("sysrpl.pdf", Forms.Form3.pdf.Text)
+                Forms.Form3.Close()
+            End Sub)
     End Sub
 
     <Fact>

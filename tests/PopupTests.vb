@@ -6,7 +6,12 @@ Public Class PopupTests
         edit("::" & vbLf & "DU" & vbLf & ";", 5)
         Forms.Form1.Activate()
         Forms.Form1.source.Focus()
-        Application.DoEvents()
+        ' The window manager, where there is one, hands the focus over in its own time.
+        For wait = 1 To 20
+            Application.DoEvents()
+            If Forms.Form1.source.Focused Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
         Forms.Form1.source.SelectionStart = 5
     End Sub
 

@@ -66,6 +66,21 @@ Module ui
         sourcebox = Forms.Form1.source
     End Sub
 
+    ''' <summary>
+    ''' Answers the dialog that opens next as a user would: a file dialog with the path typed in,
+    ''' a message box with its first button (Yes / OK).
+    ''' </summary>
+    Public Sub answer_dialog(Optional ByVal path As String = Nothing)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Dim dialog As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                               If path IsNot Nothing Then dialog.ActiveControl.Text = path
+                               dialog.AcceptButton.PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+
     ''' <summary>Calls a form's own event handler, as the event would.</summary>
     Public Sub raise(ByVal form As Form, ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
         form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {sender, e})
