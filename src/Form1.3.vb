@@ -440,6 +440,17 @@ Partial Public Class Form1
         show_prop(0)
     End Sub
 
+    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        ' An element on the designer's screen takes no focus, so the window hands it the keys
+        ' (arrows move it, Delete removes it) while no text box has them.
+        If tab.SelectedTab Is tab3 And selected_idx > -1 And Not TypeOf ActiveControl Is TextBoxBase Then
+            labels_KeyDown(selected, e)
+            labels_KeyUp(selected, e)
+            If e.KeyCode = Keys.Delete Then unselect_items() : show_prop(0)
+            e.Handled = True
+        End If
+    End Sub
+
     Private Sub batch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles batch.Click
         If folder.ShowDialog = Windows.Forms.DialogResult.OK Then batch_convert(folder.SelectedPath)
     End Sub

@@ -2135,6 +2135,7 @@ Partial Public Class Form1
         Me.Controls.Add(Me.mmenu)
         Me.MainMenuStrip = Me.mmenu
         Me.Name = "Form1"
+        Me.KeyPreview = True
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "sysRPL Lyrics 3"
         Me.mmenu.ResumeLayout(False)

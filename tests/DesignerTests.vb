@@ -34,7 +34,7 @@ Public Class DesignerTests
     End Sub
 
     <Fact>
-    Public Sub a_selected_element_drags_on_whole_pixels_and_delete_removes_it()
+    Public Sub a_selected_element_drags_on_whole_pixels_arrows_move_it_and_delete_removes_it()
         run(Sub()
                 Dim f1 = designer()
                 f1.item1.PerformClick()
@@ -46,8 +46,11 @@ Public Class DesignerTests
                 labels_MouseMove(field, New MouseEventArgs(MouseButtons.Left, 0, 31, 40, 0))
                 Assert.Equal(30, field.Left)
                 Assert.Equal("10", f1.posx2.Text)
+                raise(f1, "Form1_KeyDown", f1, New KeyEventArgs(Keys.Right))
+                Assert.Equal(33, field.Left)
                 answer_dialog()
-                labels_KeyUp(field, New KeyEventArgs(Keys.Delete))
+                raise(f1, "Form1_KeyDown", f1, New KeyEventArgs(Keys.Delete))
+                Assert.Equal(-1, selected_idx)
                 Assert.Equal(1, labels.Count)
                 Assert.False(f1.screen.Controls.Contains(field))
                 Assert.Equal(0, elements_data(1, 1))
