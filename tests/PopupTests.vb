@@ -4,6 +4,7 @@ Public Class PopupTests
     ''' <summary>Types a word in the editor, as a user would, so that the popup opens for it.</summary>
     Private Sub type_word()
         edit("::" & vbLf & "DU" & vbLf & ";", 5)
+        Forms.Form1.tab.SelectTab(0)
         Forms.Form1.Activate()
         Forms.Form1.source.Focus()
         ' The window manager, where there is one, hands the focus over in its own time.
