@@ -446,7 +446,7 @@ Partial Public Class Form1
         If tab.SelectedTab Is tab3 And selected_idx > -1 And Not TypeOf ActiveControl Is TextBoxBase Then
             labels_KeyDown(selected, e)
             labels_KeyUp(selected, e)
-            If e.KeyCode = Keys.Delete Then unselect_items() : show_prop(0)
+            If e.KeyCode = Keys.Delete Then screen_Click(sender, e)
             e.Handled = True
         End If
     End Sub
