@@ -186,6 +186,8 @@ Partial Public Class Form1
                 back = source.Text
                 source.SelectionStart = 3 : source.SelectionLength = 0
                 tab1.Text = "Code View"
+                ' A new text has no file yet, so Save asks for a name.
+                open.FileName = "" : save.FileName = ""
             End If
         End If
     End Sub
@@ -247,6 +249,11 @@ Partial Public Class Form1
 
     Private Sub replaceedit_DropDownOpened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles replaceedit.DropDownOpened
         replacetext.SelectionStart = 0 : replacetext.SelectionLength = replacetext.Text.Length : replacetext.Focus()
+    End Sub
+
+    Private Sub findedit_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles findedit.DropDownClosed, replaceedit.DropDownClosed
+        ' The boxes took the focus when the menu opened; the editor has the keys again.
+        sourcebox.Focus()
     End Sub
 
     Private Sub findedit_DropDownOpened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles findedit.DropDownOpened
@@ -339,12 +346,15 @@ Partial Public Class Form1
         If sender.Equals(pf4) Then gtype = 6
         If sender.Equals(pf5) Then gtype = 7
         refresh_options()
+        ' The list opens again once the choice has closed it, so the next one can be made.
+        BeginInvoke(New MethodInvoker(AddressOf ifile.ShowDropDown))
     End Sub
 
     Private Sub gmask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gmask.Click
         ' mask toggles between 0 and 1.
         mask = mask Xor 1
         refresh_options()
+        BeginInvoke(New MethodInvoker(AddressOf ifile.ShowDropDown))
     End Sub
 
     Private Sub imgimport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgimport.Click

@@ -805,7 +805,7 @@ Partial Public Class Form1
         Me.cmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.icode, Me.cfile, Me.ifile, Me.batch})
         Me.cmenu.Location = New System.Drawing.Point(0, 0)
         Me.cmenu.Name = "cmenu"
-        Me.cmenu.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.cmenu.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
         Me.cmenu.Size = New System.Drawing.Size(579, 28)
         Me.cmenu.TabIndex = 5
         Me.cmenu.Text = "MenuStrip1"

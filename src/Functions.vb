@@ -33,12 +33,11 @@ Module functions
     Public Sub search_for()
         ' Searching from the end of the selection makes repeated finds step to the next match
         ' instead of finding the same one again.
+        ' A find resets the mode, so the next replace starts at the selection start again.
+        lastsearch = 1
         If find_text(Form1.lookfor.Text, sourcebox.SelectionStart + sourcebox.SelectionLength) = -1 Then
             Form2.Hide()
             Form4.Hide()
-            ' A failed find resets the mode, so the next replace starts at the selection start
-            ' again.
-            lastsearch = 1
             MsgBox("Search term not found !" & vbLf & ">> " & Form1.lookfor.Text & " <<", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Find :")
         End If
     End Sub
@@ -46,6 +45,8 @@ Module functions
 '   find text in sourcebox and select it, as RichTextBox.Find does on Windows; Mono's Find only
 '   returns where it is. The length goes first, so the one SelectionChanged sees the whole match.
     Public Function find_text(ByVal text As String, ByVal start As Integer) As Integer
+        ' An empty term finds nothing (Mono's Find throws on it).
+        If text = "" Then Return -1
         find_text = sourcebox.Find(text, start, RichTextBoxFinds.None)
         If find_text > -1 Then
             sourcebox.SelectionLength = text.Length
@@ -155,8 +156,8 @@ Module functions
         Dim fd As New StreamReader(name, False)
         Form1.source.Text = fd.ReadToEnd()
         fd.Close()
-        back = Form1.source.Text
         Form1.source.Text = Replace(Form1.source.Text, vbCrLf, vbLf)
+        back = Form1.source.Text
     End Sub
 
 '   SAVE
@@ -179,15 +180,18 @@ Module functions
 
 '   ULAZAK IZ PROGRAMA
     Public Function ask_to_save(ByRef title As String)
-        ' Only Cancel returns True; unmodified text falls through and returns Nothing.
+        ' Only Cancel, in the question or in the Save dialog, returns True; unmodified text falls
+        ' through and returns Nothing.
         If back <> Form1.source.Text Then
             Select Case CInt(MsgBox("Project has been modified !" & vbLf & _
                                     "Save changes ?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, title))
                 Case MsgBoxResult.Yes
-                    ' Cancelling the save dialog still returns False, so the changes are dropped.
+                    ' Cancelling the save dialog returns True, as Cancel does, so the text stays.
                     If Form1.open.FileName = "" Then
                         If Form1.save.ShowDialog = Windows.Forms.DialogResult.OK Then
                             save_to_file(Form1.save.FileName)
+                        Else
+                            Return True
                         End If
                     Else
                         save_to_file(Form1.open.FileName)

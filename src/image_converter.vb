@@ -94,8 +94,6 @@ Module image_converter
                     .pf5.CheckState = CheckState.Checked
             End Select
 
-            .ifile.ShowDropDown()
-
         End With
     End Sub
 

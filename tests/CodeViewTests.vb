@@ -30,11 +30,13 @@ Public Class CodeViewTests
     <Fact>
     Public Sub open_turns_crlf_into_lf_and_names_the_tab()
         Dim name As String = Path.Combine(windir, "open.rpl")
-        File.WriteAllText(name, "::" & vbCrLf & "  DUP" & vbCrLf & ";")
+        File.WriteAllText(name, "::" & vbCrLf & "  DUP" & vbCrLf & ";" & vbCrLf)
         run(Sub()
                 load_from_file(name)
-                Assert.Equal("::" & vbLf & "  DUP" & vbLf & ";", Forms.Form1.source.Text)
+                Assert.Equal("::" & vbLf & "  DUP" & vbLf & ";" & vbLf, Forms.Form1.source.Text)
                 Assert.Equal("Code View - [ open.rpl ]", Forms.Form1.tab1.Text)
+                ' A file just opened counts as unchanged, so the next Open / New / Exit asks nothing.
+                Assert.False(CBool(ask_to_save("OPEN :")))
             End Sub)
     End Sub
 
@@ -52,15 +54,35 @@ Public Class CodeViewTests
     End Sub
 
     <Fact>
-    Public Sub new_asks_then_starts_again_from_the_template()
+    Public Sub new_asks_then_starts_again_from_the_template_with_no_file_name()
+        Dim name As String = Path.Combine(windir, "old.rpl")
+        File.WriteAllText(name, "DUP")
         run(Sub()
-                edit("DUP", 3)
-                Forms.Form1.tab1.Text = "Code View - [ x.rpl ]"
+                load_from_file(name)
                 answer_dialog()
                 Forms.Form1.newfile.PerformClick()
                 Assert.Equal("::" & vbLf & vbLf & ";" & vbLf & "@", Forms.Form1.source.Text)
                 Assert.Equal(3, Forms.Form1.source.SelectionStart)
                 Assert.Equal("Code View", Forms.Form1.tab1.Text)
+                ' Save and the question at Exit go to Save As, not over the file opened before.
+                Assert.Equal("", Forms.Form1.save.FileName)
+                Assert.Equal("", Forms.Form1.open.FileName)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub cancelling_the_save_dialog_at_exit_keeps_the_window_and_the_text()
+        run(Sub()
+                Forms.Form1.open.FileName = ""
+                edit("", 0)
+                Forms.Form1.source.Text = "SWAP"
+                ' Yes to "Save changes ?", then Cancel in the Save dialog.
+                answer_dialog(cancel_next:=True)
+                Forms.Form1.Close()
+                Application.DoEvents()
+                Assert.True(Forms.Form1.Visible)
+                Assert.Equal("SWAP", Forms.Form1.source.Text)
+                back = Forms.Form1.source.Text
             End Sub)
     End Sub
 
@@ -95,7 +117,7 @@ Public Class CodeViewTests
     <Fact>
     Public Sub find_steps_to_each_match_and_replace_changes_the_found_one()
         run(Sub()
-                edit("DUP SWAP DUP", 0)
+                edit("DUP SWAP DUP DUP DUP", 0)
                 Forms.Form1.lookfor.Text = "DUP"
                 Forms.Form1.search.PerformClick()
                 Assert.Equal(0, Forms.Form1.source.SelectionStart)
@@ -104,7 +126,24 @@ Public Class CodeViewTests
                 Assert.Equal(3, Forms.Form1.source.SelectionLength)
                 Forms.Form1.replacetext.Text = "DROP"
                 Forms.Form1.replace.PerformClick()
-                Assert.Equal("DUP SWAP DROP", Forms.Form1.source.Text)
+                Assert.Equal("DUP SWAP DROP DUP DUP", Forms.Form1.source.Text)
+                ' After a replace, F3 then F4 replaces the match that F3 selected.
+                Forms.Form1.search.PerformClick()
+                Forms.Form1.replace.PerformClick()
+                Assert.Equal("DUP SWAP DROP DROP DUP", Forms.Form1.source.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub an_empty_search_term_is_not_found()
+        run(Sub()
+                edit("DUP", 0)
+                Forms.Form1.lookfor.Text = ""
+                answer_dialog()
+                Forms.Form1.search.PerformClick()
+                answer_dialog()
+                Forms.Form1.replace.PerformClick()
+                Assert.Equal("DUP", Forms.Form1.source.Text)
             End Sub)
     End Sub
 

@@ -56,8 +56,6 @@ Module ui
     ''' <summary>Closes the main window with nothing to save and opens a new one, as at the next start.</summary>
     Public Sub restart()
         back = Forms.Form1.source.Text
-        ' The GROB format menu that load_options opens would outlive its window in this process.
-        Forms.Form1.ifile.HideDropDown()
         Forms.Form1.Close()
         Application.DoEvents()
         Assert.True(Forms.Form1.IsHandleCreated = False)
@@ -68,15 +66,17 @@ Module ui
 
     ''' <summary>
     ''' Answers the dialog that opens next as a user would: a file dialog with the path typed in,
-    ''' a message box with its first button (Yes / OK).
+    ''' a message box with its first button (Yes / OK), or with cancel its Cancel button; with
+    ''' cancel_next, the dialog that the answer opens is cancelled in turn.
     ''' </summary>
-    Public Sub answer_dialog(Optional ByVal path As String = Nothing)
+    Public Sub answer_dialog(Optional ByVal path As String = Nothing, Optional ByVal cancel As Boolean = False, Optional ByVal cancel_next As Boolean = False)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                t.Stop()
                                Dim dialog As Form = Application.OpenForms(Application.OpenForms.Count - 1)
                                If path IsNot Nothing Then dialog.ActiveControl.Text = path
-                               dialog.AcceptButton.PerformClick()
+                               If cancel Then dialog.CancelButton.PerformClick() Else dialog.AcceptButton.PerformClick()
+                               If cancel_next Then answer_dialog(cancel:=True)
                            End Sub
         t.Start()
     End Sub
