@@ -2128,7 +2128,7 @@ Partial Public Class Form1
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(610, 639)
         Me.Controls.Add(Me.sta)
         Me.Controls.Add(Me.tab)

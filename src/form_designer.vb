@@ -39,9 +39,9 @@ Module form_designer
         If s = " MINUSONE " Then          ' avoid be replaced with { MINUSONE }
             format_list = s
         Else
-            ' Commas become spaces, and each CRLF-separated line becomes its own brace group. Two
+            ' Commas become spaces, and each line (LF or CR LF) becomes its own brace group. Two
             ' lines "a",0 and "b",1 give  { { "a" 0 } { "b" 1 } } .
-            Dim l = Split(Replace(s, Chr(44), " "), Chr(13) + Chr(10))
+            Dim l = Split(Replace(Replace(s, Chr(44), " "), Chr(13), ""), Chr(10))
             Dim r = " { "
             Dim i As String
             For Each i In l
@@ -195,6 +195,11 @@ Module form_designer
         Form1.tab.SelectTab(0)
     End Sub
     Public Sub clear_form() ' Remove all items and set default active list ? couldn't remove Title ->remain ... 
+        ' Nothing stays selected: the form's own properties show, and its title box takes the
+        ' keys from the element that had them.
+        unselect_items()
+        show_prop(0)
+        Form1.titleinput.Focus()
         ' The title label is not in labels, so it stays and only gets its default text back.
         For Each s As Label In labels
             Form1.screen.Controls.Remove(s)
@@ -323,16 +328,16 @@ Module form_designer
                 elements_data(a, 1) = data
                 Dim y As Integer
                 For y = 2 To 21
-                    ' Columns 8 to 21 come back as Boolean, and only the exact text "True" gives
-                    ' True. Columns 2 to 7 stay text.
+                    ' Columns 8 to 21 come back as Boolean, from "True" or the ticks' "TRUE".
+                    ' Columns 2 to 7 stay text, with their line breaks back.
                     If y > 7 Then
-                        If reader.ReadLine() = "True" Then
+                        If UCase(reader.ReadLine()) = "TRUE" Then
                             elements_data(a, y) = True
                         Else
                             elements_data(a, y) = False
                         End If
                     Else
-                        elements_data(a, y) = reader.ReadLine()
+                        elements_data(a, y) = Replace(reader.ReadLine(), Chr(2), ControlChars.Lf)
                     End If
                 Next
                 ' A check field shows "√" for an initial value of "TRUE" and a blank otherwise.
@@ -346,9 +351,11 @@ Module form_designer
                 Else
                     selected.Text = Replace(elements_data(a, 7), Chr(34), "")
                 End If
-                ' Stored calculator pixels go back to screen pixels, so 33 becomes 99.
+                ' Stored calculator pixels go back to screen pixels, so 33 becomes 99. AutoSize
+                ' goes off first, as in set_properties, so the saved size stays.
                 selected.Left = left * 3
                 selected.Top = top * 3
+                selected.AutoSize = False
                 selected.Width = width * 3
                 selected.Height = height * 3
             Next
@@ -421,6 +428,8 @@ Module form_designer
         AddHandler a.MouseMove, AddressOf labels_MouseMove
         AddHandler a.KeyUp, AddressOf labels_KeyUp
         AddHandler a.KeyDown, AddressOf labels_KeyDown
+        ' Once clicked the element has the keys: arrows move it instead of the focus.
+        AddHandler a.PreviewKeyDown, Sub(o, k) k.IsInputKey = k.KeyCode >= Keys.Left And k.KeyCode <= Keys.Down
     End Sub
     Private lastprop As Integer
     ''' <summary>
@@ -698,6 +707,9 @@ Module form_designer
                     labels.Item(selected_idx).top = labels.Item(selected_idx).top + 3
                 End If
         End Select
+        ' The boxes and the guides follow, as when dragging.
+        update_properties()
+        find_alignment()
     End Sub
     Public Sub labels_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         Select Case e.KeyCode

@@ -48,6 +48,11 @@ Public Class DesignerTests
                 Assert.Equal("10", f1.posx2.Text)
                 raise(f1, "Form1_KeyDown", f1, New KeyEventArgs(Keys.Right))
                 Assert.Equal(33, field.Left)
+                ' The boxes follow the arrow keys, so typing in the panel keeps the new place.
+                Assert.Equal("11", f1.posx2.Text)
+                type(f1.help2, "prop2_Changed", "Hi")
+                Assert.Equal(33, field.Left)
+                Assert.Contains("'DROPFALSE  11 " & field.Top \ 3 & " ", compile_form())
                 answer_dialog()
                 raise(f1, "Form1_KeyDown", f1, New KeyEventArgs(Keys.Delete))
                 Assert.Equal(-1, selected_idx)
@@ -117,13 +122,38 @@ Public Class DesignerTests
     End Sub
 
     <Fact>
+    Public Sub clear_with_an_element_picked_leaves_nothing_picked()
+        run(Sub()
+                Dim f1 = designer()
+                f1.item2.PerformClick()
+                click(labels(1))
+                f1.cform.PerformClick()
+                Assert.Equal(-1, selected_idx)
+                Assert.True(f1.prop0.Visible)
+                raise(f1, "Form1_KeyDown", f1, New KeyEventArgs(Keys.Right))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub a_saved_form_opens_again_as_it_was_and_clear_empties_it()
         Dim name As String = Path.Combine(windir, "form.frm")
         run(Sub()
                 Dim f1 = designer()
                 f1.item2.PerformClick()
+                f1.item5.PerformClick()
+                click(labels(1))
+                type(f1.width2, "prop2_Changed", "40")
+                type(f1.height2, "prop2_Changed", "10")
+                f1.ticks2.Checked = True
+                raise(f1, "prop2_Changed", f1.ticks2, EventArgs.Empty)
+                click(labels(2))
+                type(f1.choose4, "prop4_Changed", """Red"",1" & vbLf & """Blue"",2")
                 f1.titleinput.Text = "Saved"
                 f1.layout2.Checked = True
+                f1.inform.Checked = True
+                Dim code As String = compile_form()
+                Assert.Contains(" 40 10 TRUE ", code)
+                Assert.Contains("{ { ""Red"" 1 } { ""Blue"" 2 } }", code)
                 answer_dialog(name)
                 f1.sform.PerformClick()
                 f1.cform.PerformClick()
@@ -132,11 +162,9 @@ Public Class DesignerTests
                 Assert.True(f1.layout1.Checked)
                 answer_dialog(name)
                 f1.lform.PerformClick()
-                Assert.Equal(1, labels.Count)
                 Assert.Equal("Saved", f1.title.Text)
                 Assert.True(f1.layout2.Checked)
-                Assert.Equal(1, elements_data(1, 1))
-                Assert.Equal("Data Field", labels(1).Text)
+                Assert.Equal(code, compile_form())
             End Sub)
     End Sub
 End Class
