@@ -789,6 +789,7 @@ Partial Public Class Form1
         Me.pic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pic.TabIndex = 3
         Me.pic.TabStop = False
+        Me.pic.WaitOnLoad = True
         '
         'status
         '
