@@ -351,13 +351,16 @@ Module form_designer
                 Else
                     selected.Text = Replace(elements_data(a, 7), Chr(34), "")
                 End If
-                ' Stored calculator pixels go back to screen pixels, so 33 becomes 99. AutoSize
-                ' goes off first, as in set_properties, so the saved size stays.
+                ' Stored calculator pixels go back to screen pixels, so 33 becomes 99. An element
+                ' saved at its text's size keeps sizing itself to its text; for a size set in its
+                ' panel AutoSize goes off first, as in set_properties, so the saved size stays.
                 selected.Left = left * 3
                 selected.Top = top * 3
-                selected.AutoSize = False
-                selected.Width = width * 3
-                selected.Height = height * 3
+                If width <> selected.PreferredWidth \ 3 Or height <> selected.PreferredHeight \ 3 Then
+                    selected.AutoSize = False
+                    selected.Width = width * 3
+                    selected.Height = height * 3
+                End If
             Next
             reader.Close()
         End If

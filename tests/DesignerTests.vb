@@ -141,6 +141,8 @@ Public Class DesignerTests
                 Dim f1 = designer()
                 f1.item2.PerformClick()
                 f1.item5.PerformClick()
+                f1.item1.PerformClick()
+                Dim size As Drawing.Size = labels(3).Size
                 click(labels(1))
                 type(f1.width2, "prop2_Changed", "40")
                 type(f1.height2, "prop2_Changed", "10")
@@ -164,6 +166,9 @@ Public Class DesignerTests
                 f1.lform.PerformClick()
                 Assert.Equal("Saved", f1.title.Text)
                 Assert.True(f1.layout2.Checked)
+                Assert.Equal(New Drawing.Size(120, 30), labels(1).Size)
+                ' A Label that was never resized still shows its whole text.
+                Assert.Equal(size, labels(3).Size)
                 Assert.Equal(code, compile_form())
             End Sub)
     End Sub
