@@ -176,7 +176,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub newfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles newfile.Click
-        If MsgBox("This will close the current project" & ControlChars.Lf & "and start new..." & ControlChars.Lf & ControlChars.Lf & "Are you sure ?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "New project :") = MsgBoxResult.Yes Then
+        If MsgBox("This will close the current project" & ControlChars.Lf & "and start new..." & ControlChars.Lf & ControlChars.Lf & "Are you sure ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "New project :") = MsgBoxResult.Yes Then
             If Not ask_to_save("NEW :") Then
                 source.Focus()
                 ' Keep this template in step with the SelectionStart of 3 below and in

@@ -205,8 +205,9 @@ Module form_designer
             Form1.screen.Controls.Remove(s)
         Next
         labels.Clear()
-        ' Only the count is reset here. elements_data itself is not cleared.
+        ' The count and the rows start again, so a new element takes no value of a cleared one.
         total_elements = 1
+        ReDim elements_data(50, 21)
         Form1.layout1.Checked = True ' List mode...
         Form1.ifmain.Checked = True
         Form1.title.Text = "title"
@@ -281,88 +282,87 @@ Module form_designer
             Dim a
             a = total_elements
             Dim radio = {Form1.layout1, Form1.ifmain, Form1.doinputform, Form1.inform}
-            Dim reader As StreamReader
-            reader = New StreamReader(Form1.import.FileName, False)
-            Form1.title.Text = reader.ReadLine()
-            Form1.titleinput.Text = Form1.title.Text
-            ' The saved count is total_elements, one past the number of elements, so 4 means 3
-            ' elements.
-            Dim total = Val(reader.ReadLine()) - 1
-            formhandler = Replace(reader.ReadLine(), Chr(2), ControlChars.Lf)
-            Form1.handler.Text = formhandler
-            If reader.ReadLine() = "80" Then
-                radio(0).Checked = True
-            Else
-                Form1.layout2.Checked = True
-            End If
-            ' This line is used as an index into radio: 0 layout1, 1 ifmain, 2 doinputform, 3
-            ' inform.
-            radio(Val(reader.ReadLine())).checked = True
-            Dim x As Integer
-            For x = 1 To total
-                Dim left As Integer = Val(reader.ReadLine())
-                Dim top As Integer = Val(reader.ReadLine())
-                Dim width As Integer = Val(reader.ReadLine())
-                Dim height As Integer = Val(reader.ReadLine())
-                Dim title As String = reader.ReadLine()
-                Dim data = Val(reader.ReadLine())
-                Select Case data
-                    Case 0
-                        add_form_element("Label")
-                    Case 1
-                        add_form_element("Data Field")
-                    Case 23
-                        add_form_element("Extended Data")
-                    Case 32
-                        add_form_element("Check Field")
-                    Case 2
-                        add_form_element("Choose Field")
-                    Case 12
-                        add_form_element("Combo Field")
-                End Select
-                ' add_form_element has just advanced total_elements, so this is the row of the new
-                ' element.
-                a = total_elements - 1
-                selected = labels.Item(labels.Count)
-                elements_data(a, 0) = Replace(title, Chr(2), ControlChars.Lf)
-                elements_data(a, 1) = data
-                Dim y As Integer
-                For y = 2 To 21
-                    ' Columns 8 to 21 come back as Boolean, from "True" or the ticks' "TRUE".
-                    ' Columns 2 to 7 stay text, with their line breaks back.
-                    If y > 7 Then
-                        If UCase(reader.ReadLine()) = "TRUE" Then
-                            elements_data(a, y) = True
+            Using reader As New StreamReader(Form1.import.FileName, False)
+                Form1.title.Text = reader.ReadLine()
+                Form1.titleinput.Text = Form1.title.Text
+                ' The saved count is total_elements, one past the number of elements, so 4 means 3
+                ' elements.
+                Dim total = Val(reader.ReadLine()) - 1
+                formhandler = Replace(reader.ReadLine(), Chr(2), ControlChars.Lf)
+                Form1.handler.Text = formhandler
+                If reader.ReadLine() = "80" Then
+                    radio(0).Checked = True
+                Else
+                    Form1.layout2.Checked = True
+                End If
+                ' This line is used as an index into radio: 0 layout1, 1 ifmain, 2 doinputform, 3
+                ' inform.
+                radio(Val(reader.ReadLine())).checked = True
+                Dim x As Integer
+                For x = 1 To total
+                    Dim left As Integer = Val(reader.ReadLine())
+                    Dim top As Integer = Val(reader.ReadLine())
+                    Dim width As Integer = Val(reader.ReadLine())
+                    Dim height As Integer = Val(reader.ReadLine())
+                    Dim title As String = reader.ReadLine()
+                    Dim data = Val(reader.ReadLine())
+                    Select Case data
+                        Case 0
+                            add_form_element("Label")
+                        Case 1
+                            add_form_element("Data Field")
+                        Case 23
+                            add_form_element("Extended Data")
+                        Case 32
+                            add_form_element("Check Field")
+                        Case 2
+                            add_form_element("Choose Field")
+                        Case 12
+                            add_form_element("Combo Field")
+                    End Select
+                    ' add_form_element has just advanced total_elements, so this is the row of the new
+                    ' element.
+                    a = total_elements - 1
+                    selected = labels.Item(labels.Count)
+                    elements_data(a, 0) = Replace(title, Chr(2), ControlChars.Lf)
+                    elements_data(a, 1) = data
+                    Dim y As Integer
+                    For y = 2 To 21
+                        ' Columns 8 to 21 come back as Boolean, from "True" or the ticks' "TRUE".
+                        ' Columns 2 to 7 stay text, with their line breaks back.
+                        If y > 7 Then
+                            If UCase(reader.ReadLine()) = "TRUE" Then
+                                elements_data(a, y) = True
+                            Else
+                                elements_data(a, y) = False
+                            End If
                         Else
-                            elements_data(a, y) = False
+                            elements_data(a, y) = Replace(reader.ReadLine(), Chr(2), ControlChars.Lf)
+                        End If
+                    Next
+                    ' A check field shows "√" for an initial value of "TRUE" and a blank otherwise.
+                    ' Other types show their initial value without quotes.
+                    If elements_data(a, 1) = 32 Then
+                        If elements_data(a, 7) = "TRUE" Then
+                            selected.Text = "√"
+                        Else
+                            selected.Text = " "
                         End If
                     Else
-                        elements_data(a, y) = Replace(reader.ReadLine(), Chr(2), ControlChars.Lf)
+                        selected.Text = Replace(elements_data(a, 7), Chr(34), "")
+                    End If
+                    ' Stored calculator pixels go back to screen pixels, so 33 becomes 99. An element
+                    ' saved at its text's size keeps sizing itself to its text; for a size set in its
+                    ' panel AutoSize goes off first, as in set_properties, so the saved size stays.
+                    selected.Left = left * 3
+                    selected.Top = top * 3
+                    If width <> selected.PreferredWidth \ 3 Or height <> selected.PreferredHeight \ 3 Then
+                        selected.AutoSize = False
+                        selected.Width = width * 3
+                        selected.Height = height * 3
                     End If
                 Next
-                ' A check field shows "√" for an initial value of "TRUE" and a blank otherwise.
-                ' Other types show their initial value without quotes.
-                If elements_data(a, 1) = 32 Then
-                    If elements_data(a, 7) = "TRUE" Then
-                        selected.Text = "√"
-                    Else
-                        selected.Text = " "
-                    End If
-                Else
-                    selected.Text = Replace(elements_data(a, 7), Chr(34), "")
-                End If
-                ' Stored calculator pixels go back to screen pixels, so 33 becomes 99. An element
-                ' saved at its text's size keeps sizing itself to its text; for a size set in its
-                ' panel AutoSize goes off first, as in set_properties, so the saved size stays.
-                selected.Left = left * 3
-                selected.Top = top * 3
-                If width <> selected.PreferredWidth \ 3 Or height <> selected.PreferredHeight \ 3 Then
-                    selected.AutoSize = False
-                    selected.Width = width * 3
-                    selected.Height = height * 3
-                End If
-            Next
-            reader.Close()
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -798,11 +798,11 @@ Module form_designer
                     i = True
                 End If
                 If (h2 = 0) Or (h22 = 0) Then
-                    canvas.DrawLine(valign, s.Left + s.Width, 0, s.Left + s.Width, Form1.screen.Width)
+                    canvas.DrawLine(valign, s.Left + s.Width, 0, s.Left + s.Width, Form1.screen.Height)
                     i = True
                 End If
                 If h23 = 0 Then
-                    canvas.DrawLine(valign, selected.Left + selected.Width, 0, selected.Left + selected.Width, Form1.screen.Width)
+                    canvas.DrawLine(valign, selected.Left + selected.Width, 0, selected.Left + selected.Width, Form1.screen.Height)
                     i = True
                 End If
             End If

@@ -760,6 +760,8 @@ Module image_converter
                 Case 7
                     Form1.source.SelectedText = ConvertAndImportPF(5)
             End Select
+            ' The pixels are let go at once, so the image file is not held open.
+            bmp.Dispose()
             ' The inverter is put back so the next conversion starts inverted again.
             inverter = 255
             reset_progress()
@@ -807,6 +809,7 @@ Module image_converter
                     Case 7
                         ConvertAndSavePF(5, name)
                 End Select
+                bmp.Dispose()
                 inverter = 255
                 reset_progress()
                 Cursor.Current = Cursors.Default
@@ -847,6 +850,7 @@ Module image_converter
                 Case 7
                     ConvertAndSavePF(5, name)
             End Select
+            bmp.Dispose()
             inverter = 255
             reset_progress()
             Cursor.Current = Cursors.Default

@@ -122,15 +122,22 @@ Public Class DesignerTests
     End Sub
 
     <Fact>
-    Public Sub clear_with_an_element_picked_leaves_nothing_picked()
+    Public Sub clear_leaves_nothing_picked_and_no_value_of_the_cleared_elements()
         run(Sub()
                 Dim f1 = designer()
                 f1.item2.PerformClick()
                 click(labels(1))
+                type(f1.help2, "prop2_Changed", "Old help")
                 f1.cform.PerformClick()
                 Assert.Equal(-1, selected_idx)
                 Assert.True(f1.prop0.Visible)
                 raise(f1, "Form1_KeyDown", f1, New KeyEventArgs(Keys.Right))
+                ' A field added after Clear starts with no help of its own.
+                f1.item2.PerformClick()
+                click(labels(1))
+                Assert.Equal("", f1.help2.Text)
+                Assert.Equal("Help display area", f1.help.Text)
+                Assert.DoesNotContain("Old help", compile_form())
             End Sub)
     End Sub
 
