@@ -373,6 +373,9 @@ Module form_designer
         labels.Add(New Label)
         Dim pos = labels.Count
         labels.Item(pos).AutoSize = True
+        ' Mono leaves out the border when it sizes a Label to its text with TextRenderer, and then
+        ' draws no text in the bordered fields; the GDI+ sizing counts it.
+        labels.Item(pos).UseCompatibleTextRendering = True
         labels.Item(pos).Font = New Font("Lucida Console", 14, FontStyle.Regular)
         labels.Item(pos).Text = type
         ' New elements start just below the title bar, the same upper limit that dragging and the

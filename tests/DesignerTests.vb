@@ -30,6 +30,10 @@ Public Class DesignerTests
                 Assert.Equal(7, total_elements)
                 Assert.True(f1.screen.Controls.Contains(labels(6)))
                 Assert.Equal({0, 1, 23, 32, 12, 2}, Enumerable.Range(1, 6).Select(Function(i) CInt(elements_data(i, 1))).ToArray())
+                ' Each element's text has room for its line inside the border.
+                For Each element As Label In labels
+                    Assert.InRange(element.Font.Height, 1, element.ClientSize.Height)
+                Next
             End Sub)
     End Sub
 

@@ -19,6 +19,8 @@ Module ui
         Dim worker As New Thread(Sub()
                                      ' The test host's own arguments are not the program's.
                                      command_line()
+                                     ' Text is drawn as the program's start sets it (My.Application).
+                                     Application.SetCompatibleTextRenderingDefault(False)
                                      For Each job In jobs.GetConsumingEnumerable()
                                          job()
                                      Next
