@@ -31,7 +31,7 @@ Module form_designer
     '----------------------------------------------------------------------------------
     ' Form Designer Tooltips functions => try to be smart with propeties
     Public Function quote(ByRef s As String)
-        quote = Chr(34) + s + Chr(34) ' Return s in quotes "" 
+        quote = ControlChars.Quote + s + ControlChars.Quote ' Return s in quotes "" 
     End Function
     Public Function format_list(ByRef s As String)              ' add { } to a list 
         ' Exact match only, spaces included. This is the default add_form_element stores in column
@@ -41,7 +41,7 @@ Module form_designer
         Else
             ' Commas become spaces, and each line (LF or CR LF) becomes its own brace group. Two
             ' lines "a",0 and "b",1 give  { { "a" 0 } { "b" 1 } } .
-            Dim l = Split(Replace(Replace(s, Chr(44), " "), Chr(13), ""), Chr(10))
+            Dim l = Split(Replace(Replace(s, ",", " "), ControlChars.Cr, ""), ControlChars.Lf)
             Dim r = " { "
             Dim i As String
             For Each i In l
@@ -77,56 +77,31 @@ Module form_designer
             ' x advances with the loop, so it stays the elements_data row of label s.
             For Each s In labels                                                ' for each label . label ,points,width , height 
                 x = x + 1
-                Dim t = elements_data(x, 1)
-                Select Case t
+                Select Case elements_data(x, 1)
                     Case 0 ''''''''' skip label
                         ' Screen pixels are three times the calculator's, so geometry is divided
                         ' by 3 with integer division. A label at Left 100 is written as 33.
                         Dim p = "{ 0 GROB 0002E 6000041000123710155110173310155110753770000000 " + CStr(s.Left \ 3) + " " + CStr(s.Top \ 3) + " " + CStr(s.Width \ 3) + " " + CStr(s.Height \ 3) + " "
-                        Dim k As Label = s
-                        Dim l As String = k.Text
-                        Dim q = quote(l)
-                        k.Text = l
-                        Code = Code & p & q & " } "
+                        Code = Code & p & quote(s.Text) & " } "
                     Case 1  ''''''''' variable
                         Dim p = "{ 1 GROB 0002E 6000041000888EC0EDEEA0CDCEA0EDEEA0E888C0FFFFF0 " + CStr(s.Left \ 3) + " " + CStr(s.Top \ 3) + " " + CStr(s.Width \ 3) + " " + CStr(s.Height \ 3) + " "
-                        Dim r = p & UCase(elements_data(x, 21)) & validate_allowed(x)
-                        Dim l As String = elements_data(x, 3)
-                        Dim q = quote(l)
-                        elements_data(x, 3) = l
-                        Code = Code & r & q & " " & elements_data(x, 7) & " } "
+                        Code = Code & p & UCase(elements_data(x, 21)) & validate_allowed(x) & quote(elements_data(x, 3)) & " " & elements_data(x, 7) & " } "
                     Case 23  ' Queue data
                         Dim p = "{ 2 GROB 0002E 6000041000888EC0EDEEA0CDCEA0EDEEA0E888C0FFFFF0 " + CStr(s.Left \ 3) + " " + CStr(s.Top \ 3) + " " + CStr(s.Width \ 3) + " " + CStr(s.Height \ 3) & validate_allowed(x)
-                        Dim l As String = elements_data(x, 3)
-                        Dim q = quote(l)
-                        elements_data(x, 3) = l
-                        Code = Code & p & q & " " & elements_data(x, 7) & " } "
+                        Code = Code & p & quote(elements_data(x, 3)) & " " & elements_data(x, 7) & " } "
                     Case 32  ''''' Check boxes 
                         Dim p = "{ 4 GROB 0001C 9000060000F3F3F2722383D302F3 " + CStr(s.Left \ 3) + " " + CStr(s.Top \ 3) + " " + CStr(s.Width \ 3) + " " + CStr(s.Height \ 3) + " "
-                        Dim l As String = elements_data(x, 3)
-                        Dim q = quote(l)
-                        elements_data(x, 3) = l
-                        Code = Code & p & q & " " & UCase(elements_data(x, 7)) & " } "
+                        Code = Code & p & quote(elements_data(x, 3)) & " " & UCase(elements_data(x, 7)) & " } "
                     Case 2, 12  ''''''''' list
                         Dim p = "{ 3 GROB 0002E 6000041000888EC0EDEEA0CDCEA0EDEEA0E888C0FFFFF0 " + CStr(s.Left \ 3) + " " + CStr(s.Top \ 3) + " " + CStr(s.Width \ 3) + " " + CStr(s.Height \ 3) + " "
-                        Dim l As String = elements_data(x, 3)
-                        Dim q = quote(l)
-                        elements_data(x, 3) = l
-                        Dim k As String = elements_data(x, 4)
-                        Dim r = format_list(k)
-                        elements_data(x, 4) = k
-                        Code = Code & p & q & " " & r & elements_data(x, 7) & " } "
+                        Code = Code & p & quote(elements_data(x, 3)) & " " & format_list(elements_data(x, 4)) & elements_data(x, 7) & " } "
                     ' Type codes not listed above add nothing to the output.
                     Case Else ''''''''   else not yet supported 
 
                 End Select
             Next
             Code = Code + "} "
-            Dim ttl As Label = Form1.title
-            Dim a As String = ttl.Text
-            Dim m = quote(a)
-            ttl.Text = a
-            Code = Code & m & " } "
+            Code = Code & quote(Form1.title.Text) & " } "
             compile_form = Code
         Else                                               ' else not checking inform ? just a list designer...
             Dim kk As Integer = 0, key As Integer = 0
@@ -139,11 +114,7 @@ Module form_designer
                 x = x + 1
                 If elements_data(x, 1) = 0 Then
                     kk = kk + 1
-                    Dim t As Label = s
-                    Dim k As String = t.Text
-                    Dim l = quote(k)
-                    t.Text = k
-                    keyhead = keyhead & l & " " & s.Left \ 3 & " " & s.Top \ 3 & " " & ControlChars.Lf
+                    keyhead = keyhead & quote(s.Text) & " " & s.Left \ 3 & " " & s.Top \ 3 & " " & ControlChars.Lf
                 Else
                     key = key + 1
                     code = code & elements_data(x, 0) & " " _
@@ -154,25 +125,13 @@ Module form_designer
                         & elements_data(x, 1) _
                         & validate_allowed(x) _
                         & elements_data(x, 2) & " "
-                    Dim p As String = elements_data(x, 3)
-                    Dim q = quote(p)
-                    elements_data(x, 3) = p
-                    code = code & q
-
-                    Dim c As String = elements_data(x, 4)
-                    Dim r = format_list(c)
-                    elements_data(x, 4) = c
-                    code = code & r & elements_data(x, 5) & " " & elements_data(x, 6) & " " & elements_data(x, 7) & ControlChars.Lf
+                    code = code & quote(elements_data(x, 3))
+                    code = code & format_list(elements_data(x, 4)) & elements_data(x, 5) & " " & elements_data(x, 6) & " " & elements_data(x, 7) & ControlChars.Lf
                 End If
             Next
             ' Final layout is headers, field lines, header count, field count, form handler, then
             ' the quoted title.
-            Dim k1 = keyhead + code + CStr(kk) + " " + CStr(key) + " " + formhandler + " "
-            Dim t1 As Label = Form1.title
-            Dim p1 As String = t1.Text
-            Dim q1 = quote(p1)
-            t1.Text = p1
-            keyhead = k1 & q1 & " " & ControlChars.Lf
+            keyhead = keyhead + code + CStr(kk) + " " + CStr(key) + " " + formhandler + " " & quote(Form1.title.Text) & " " & ControlChars.Lf
 
             If Form1.doinputform.Checked Then
                 keyhead = keyhead + "DoInputForm "
@@ -188,7 +147,7 @@ Module form_designer
         ' text with nothing selected.
         Form1.source.SelectedText = compile_form()
         With Form1.source
-            .SelectionStart = .SelectionStart + Form1.source.SelectionLength
+            .SelectionStart = .SelectionStart + .SelectionLength
         End With
         Form1.source.SelectionLength = 0
         Form1.formstat.Text = "DONE... Imported to code !"
@@ -280,7 +239,6 @@ Module form_designer
         If Form1.import.ShowDialog() = Windows.Forms.DialogResult.OK Then
             clear_form()
             Dim a
-            a = total_elements
             Dim radio = {Form1.layout1, Form1.ifmain, Form1.doinputform, Form1.inform}
             Using reader As New StreamReader(Form1.import.FileName, False)
                 Form1.title.Text = reader.ReadLine()
@@ -349,7 +307,7 @@ Module form_designer
                             selected.Text = " "
                         End If
                     Else
-                        selected.Text = Replace(elements_data(a, 7), Chr(34), "")
+                        selected.Text = Replace(elements_data(a, 7), ControlChars.Quote, "")
                     End If
                     ' Stored calculator pixels go back to screen pixels, so 33 becomes 99. An element
                     ' saved at its text's size keeps sizing itself to its text; for a size set in its
@@ -605,7 +563,7 @@ Module form_designer
                         selected.Height = Val(Form1.height1.Text) * 3
                     End If
                 Case 2
-                    selected.Text = Replace(Form1.init2.Text, Chr(34), "")
+                    selected.Text = Replace(Form1.init2.Text, ControlChars.Quote, "")
                     selected.Left = Val(Form1.posx2.Text) * 3
                     selected.Top = Val(Form1.posy2.Text) * 3
                     elements_data(selected_idx, 3) = Form1.help2.Text
@@ -638,7 +596,7 @@ Module form_designer
                 Case 4
                     selected.Left = Val(Form1.posx4.Text) * 3
                     selected.Top = Val(Form1.posy4.Text) * 3
-                    selected.Text = Replace(Form1.init4.Text, Chr(34), "")
+                    selected.Text = Replace(Form1.init4.Text, ControlChars.Quote, "")
                     If sender.equals(Form1.width4) Or sender.equals(Form1.height4) Then
                         selected.AutoSize = False
                         selected.Width = Val(Form1.width4.Text) * 3
