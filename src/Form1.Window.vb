@@ -16,9 +16,8 @@ Partial Public Class Form1
 
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Whatever ask_to_save returns goes through CBool, so any True or nonzero result cancels
-        ' the close and keeps the window open, while False or zero lets it close.
-        e.Cancel = CBool(ask_to_save("EXIT :"))
+        ' True (Cancel) keeps the window open; False, or Nothing for unchanged text, lets it close.
+        e.Cancel = ask_to_save("EXIT :")
         ' This runs whether or not the close was cancelled, so options are stored even when the
         ' user backs out of exiting.
         save_options()

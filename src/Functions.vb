@@ -135,9 +135,9 @@ Module functions
             Form1.autocomplete.CheckState = CInt(tmp.ReadLine())
             Form1.autoident.CheckState = CInt(tmp.ReadLine())
             Form1.showdiag.CheckState = CInt(tmp.ReadLine())
-            dtype = CDbl(tmp.ReadLine())
-            gtype = CDbl(tmp.ReadLine())
-            mask = CDbl(tmp.ReadLine())
+            dtype = CInt(tmp.ReadLine())
+            gtype = CInt(tmp.ReadLine())
+            mask = CInt(tmp.ReadLine())
             ' Runs after the check boxes are restored so recg and idnt match them.
             update_status()
             refresh_options()
@@ -183,8 +183,8 @@ Module functions
         ' Only Cancel, in the question or in the Save dialog, returns True; unmodified text falls
         ' through and returns Nothing.
         If back <> Form1.source.Text Then
-            Select Case CInt(MsgBox("Project has been modified !" & vbLf & _
-                                    "Save changes ?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, title))
+            Select Case MsgBox("Project has been modified !" & vbLf & _
+                                    "Save changes ?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, title)
                 Case MsgBoxResult.Yes
                     ' Cancelling the save dialog returns True, as Cancel does, so the text stays.
                     If Form1.open.FileName = "" Then
