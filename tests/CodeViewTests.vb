@@ -1,4 +1,4 @@
-''' <summary>Start, the File / Edit / Options menus and the editor (shared/JOBS.md 1, 4-11, 14).</summary>
+''' <summary>Start, the File / Edit / Options menus and the editor.</summary>
 Public Class CodeViewTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports System.Drawing
 
-''' <summary>The Image converter and the GROB format menu (shared/JOBS.md 16, 18-22).</summary>
+''' <summary>The Image converter and the GROB format menu.</summary>
 Public Class ConverterTests
 
     ''' <summary>A 10 x 2 picture: five black pixels, then five white ones, on each row.</summary>

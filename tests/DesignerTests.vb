@@ -1,4 +1,4 @@
-''' <summary>The Form Designer (shared/JOBS.md 24-29).</summary>
+''' <summary>The Form Designer.</summary>
 Public Class DesignerTests
 
     ''' <summary>Clicks an element on the screen, as a user would.</summary>

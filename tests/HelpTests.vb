@@ -1,4 +1,4 @@
-''' <summary>The Help menu (shared/JOBS.md 30-33).</summary>
+''' <summary>The Help menu.</summary>
 Public Class HelpTests
 
     <Fact>

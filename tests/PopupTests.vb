@@ -1,4 +1,4 @@
-''' <summary>Auto Complete and the reference tip (shared/JOBS.md 12, 13).</summary>
+''' <summary>Auto Complete and the reference tip.</summary>
 Public Class PopupTests
 
     ''' <summary>Types a word in the editor, as a user would, so that the popup opens for it.</summary>
