@@ -104,7 +104,7 @@ Module form_designer
             Code = Code & quote(Form1.title.Text) & " } "
             compile_form = Code
         Else                                               ' else not checking inform ? just a list designer...
-            Dim kk As Integer = 0, key As Integer = 0
+            Dim header_count As Integer = 0, field_count As Integer = 0
             Dim keyhead As String
             Dim code As String
 
@@ -113,10 +113,10 @@ Module form_designer
             For Each s In labels                                    ' for each lable... look for type ( header or item) ... 1st KEy , KKEys 
                 x = x + 1
                 If elements_data(x, 1) = 0 Then
-                    kk = kk + 1
+                    header_count = header_count + 1
                     keyhead = keyhead & quote(s.Text) & " " & s.Left \ 3 & " " & s.Top \ 3 & " " & ControlChars.Lf
                 Else
-                    key = key + 1
+                    field_count = field_count + 1
                     code = code & elements_data(x, 0) & " " _
                         & s.Left \ 3 & " " _
                         & s.Top \ 3 & " " _
@@ -131,7 +131,7 @@ Module form_designer
             Next
             ' Final layout is headers, field lines, header count, field count, form handler, then
             ' the quoted title.
-            keyhead = keyhead + code + CStr(kk) + " " + CStr(key) + " " + formhandler + " " & quote(Form1.title.Text) & " " & ControlChars.Lf
+            keyhead = keyhead + code + CStr(header_count) + " " + CStr(field_count) + " " + formhandler + " " & quote(Form1.title.Text) & " " & ControlChars.Lf
 
             If Form1.doinputform.Checked Then
                 keyhead = keyhead + "DoInputForm "
@@ -238,7 +238,7 @@ Module form_designer
         Form1.import.DefaultExt = "frm"
         If Form1.import.ShowDialog() = Windows.Forms.DialogResult.OK Then
             clear_form()
-            Dim a
+            Dim row
             Dim radio = {Form1.layout1, Form1.ifmain, Form1.doinputform, Form1.inform}
             Using reader As New StreamReader(Form1.import.FileName, False)
                 Form1.title.Text = reader.ReadLine()
@@ -262,9 +262,9 @@ Module form_designer
                     Dim top As Integer = Val(reader.ReadLine())
                     Dim width As Integer = Val(reader.ReadLine())
                     Dim height As Integer = Val(reader.ReadLine())
-                    Dim title As String = reader.ReadLine()
-                    Dim data = Val(reader.ReadLine())
-                    Select Case data
+                    Dim element_handler As String = reader.ReadLine()
+                    Dim type_code = Val(reader.ReadLine())
+                    Select Case type_code
                         Case 0
                             add_form_element("Label")
                         Case 1
@@ -280,34 +280,34 @@ Module form_designer
                     End Select
                     ' add_form_element has just advanced total_elements, so this is the row of the new
                     ' element.
-                    a = total_elements - 1
+                    row = total_elements - 1
                     selected = labels.Item(labels.Count)
-                    elements_data(a, 0) = Replace(title, Chr(2), ControlChars.Lf)
-                    elements_data(a, 1) = data
+                    elements_data(row, 0) = Replace(element_handler, Chr(2), ControlChars.Lf)
+                    elements_data(row, 1) = type_code
                     Dim y As Integer
                     For y = 2 To 21
                         ' Columns 8 to 21 come back as Boolean, from "True" or the ticks' "TRUE".
                         ' Columns 2 to 7 stay text, with their line breaks back.
                         If y > 7 Then
                             If UCase(reader.ReadLine()) = "TRUE" Then
-                                elements_data(a, y) = True
+                                elements_data(row, y) = True
                             Else
-                                elements_data(a, y) = False
+                                elements_data(row, y) = False
                             End If
                         Else
-                            elements_data(a, y) = Replace(reader.ReadLine(), Chr(2), ControlChars.Lf)
+                            elements_data(row, y) = Replace(reader.ReadLine(), Chr(2), ControlChars.Lf)
                         End If
                     Next
                     ' A check field shows "√" for an initial value of "TRUE" and a blank otherwise.
                     ' Other types show their initial value without quotes.
-                    If elements_data(a, 1) = 32 Then
-                        If elements_data(a, 7) = "TRUE" Then
+                    If elements_data(row, 1) = 32 Then
+                        If elements_data(row, 7) = "TRUE" Then
                             selected.Text = "√"
                         Else
                             selected.Text = " "
                         End If
                     Else
-                        selected.Text = Replace(elements_data(a, 7), ControlChars.Quote, "")
+                        selected.Text = Replace(elements_data(row, 7), ControlChars.Quote, "")
                     End If
                     ' Stored calculator pixels go back to screen pixels, so 33 becomes 99. An element
                     ' saved at its text's size keeps sizing itself to its text; for a size set in its
@@ -386,14 +386,14 @@ Module form_designer
         labels.Item(pos).BringToFront()
         labels.Item(pos).tabindex = pos
         total_elements = total_elements + 1
-        Dim a As Label
-        a = labels.Item(pos)
-        AddHandler a.MouseDown, AddressOf labels_MouseDown
-        AddHandler a.MouseMove, AddressOf labels_MouseMove
-        AddHandler a.KeyUp, AddressOf labels_KeyUp
-        AddHandler a.KeyDown, AddressOf labels_KeyDown
+        Dim element As Label
+        element = labels.Item(pos)
+        AddHandler element.MouseDown, AddressOf labels_MouseDown
+        AddHandler element.MouseMove, AddressOf labels_MouseMove
+        AddHandler element.KeyUp, AddressOf labels_KeyUp
+        AddHandler element.KeyDown, AddressOf labels_KeyDown
         ' Once clicked the element has the keys: arrows move it instead of the focus.
-        AddHandler a.PreviewKeyDown, Sub(o, k) k.IsInputKey = k.KeyCode >= Keys.Left And k.KeyCode <= Keys.Down
+        AddHandler element.PreviewKeyDown, Sub(o, k) k.IsInputKey = k.KeyCode >= Keys.Left And k.KeyCode <= Keys.Down
     End Sub
     Private lastprop As Integer
     ''' <summary>
