@@ -164,8 +164,8 @@ Module functions
     Public Sub save_to_file(ByRef name As String)
         Dim tmp As Array = Split(name, Path.DirectorySeparatorChar)
         Form1.tab1.Text = "Code View - [ " & tmp(tmp.Length - 1) & " ]"
-        Dim temp1 As Integer = Form1.source.SelectionStart
-        Dim temp2 As Integer = Form1.source.SelectionLength
+        Dim sel_start As Integer = Form1.source.SelectionStart
+        Dim sel_length As Integer = Form1.source.SelectionLength
         ' Files are always written with LF line endings.
         Form1.source.Text = Replace(Form1.source.Text, vbCrLf, vbLf)
         Dim fs As New StreamWriter(name, False)
@@ -174,8 +174,8 @@ Module functions
         ' Matching back to the saved text makes ask_to_save see no changes.
         back = Form1.source.Text
         ' The selection is put back because replacing Text moves it.
-        Form1.source.SelectionStart = temp1
-        Form1.source.SelectionLength = temp2
+        Form1.source.SelectionStart = sel_start
+        Form1.source.SelectionLength = sel_length
     End Sub
 
 '   ULAZAK IZ PROGRAMA
@@ -223,14 +223,14 @@ Module functions
             Dim ind As Integer = box.SelectionStart
             Dim i As Integer
             Dim n
-            Dim g, found As Boolean
+            Dim end_found, found As Boolean
             Dim tmp As String
             ' The scan looks at most 24 characters either side of the caret, and any character
             ' below code 33 ends the word.
             i = ind - 24
             If i < 1 Then i = 0
             found = False
-            g = False
+            end_found = False
             tmp = ""
             ' Later search and position calls now work on this box.
             sourcebox = box
@@ -246,11 +246,11 @@ Module functions
             i = box.SelectionStart
             n = ind + 24
             If n > box.Text.Length Then n = box.Text.Length
-            While i < n And Not g
+            While i < n And Not end_found
                 i = i + 1
                 If Asc(Mid(box.Text, i, 1)) < 33 Then
                     i = i - 1
-                    g = True
+                    end_found = True
                 End If
             End While
             ' For "ab cd" with the caret at 4, ind is 3 and i is 5, giving "cd", which is then
